@@ -538,7 +538,7 @@ LoadMe:
         sender_.Text = ""
         ListT2 = "0"
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         End
     End Sub
     Private Sub ParData()

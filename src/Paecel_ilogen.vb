@@ -113,7 +113,7 @@ L1:
 
         Parcel_Info_ilogen.TextBox0.Text = ListView1.SelectedItems(0).SubItems(1).Text
         Parcel_Info_ilogen.TextBox1.Text = ListView1.SelectedItems(0).SubItems(2).Text
-        Parcel_Info_ilogen.TextBox2.Text = ListView1.SelectedItems(0).SubItems(4).Text
+        Parcel_Info_ilogen.TextBox2.Text = ListView1.SelectedItems(0).SubItems(3).Text
         Parcel_Info_ilogen.TextBox3.Text = ListView1.SelectedItems(0).SubItems(0).Text
         Parcel_Info_ilogen.Show()
     End Sub

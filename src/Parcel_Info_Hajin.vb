@@ -1,0 +1,3 @@
+Public Class Parcel_Info_Hajin
+
+End Class

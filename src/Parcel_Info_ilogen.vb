@@ -1,0 +1,3 @@
+Public Class Parcel_Info_ilogen
+
+End Class
