@@ -24,7 +24,8 @@ Public Class Paecel_ilogen
             ' The page is decoded as EUC-KR. With another encoding the Korean markers used by
             ' Get_CJ would not match.
             tr = New StreamReader(webRes.GetResponseStream(), Encoding.GetEncoding("euc-kr"))
-            Return tr.ReadToEnd()
+            getSource = tr.ReadToEnd()
+            webRes.Close()
         Else
             webReq.Abort()
         End If

@@ -17,6 +17,7 @@ Public Class Parcel_Hajin
         If webRes.StatusCode = HttpStatusCode.OK Then
             tr = New StreamReader(webRes.GetResponseStream(), Encoding.GetEncoding(webRes.CharacterSet))
             strContent = tr.ReadToEnd
+            webRes.Close()
         Else
             webReq.Abort()
         End If

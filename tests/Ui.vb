@@ -84,17 +84,15 @@ Module Ui
     ''' </summary>
     Sub Answer(ParamArray replies As String())
         Dim queue As New Queue(Of String)(replies)
-        Dim answered As Form = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    Dim box = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
-                                   If box Is Nothing OrElse box Is answered Then Return
-                                   answered = box
+                                   If box Is Nothing Then Return
                                    Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    Seen.Add(box.Text & "|" & If(text Is Nothing, "", text.GetValue(box)))
                                    Dim reply = queue.Dequeue().Split("|"c)
                                    If queue.Count = 0 Then timer.Stop()
-                                   If reply.Length > 1 Then All(box).OfType(Of ComboBox).Last().Text = reply(1)
+                                   If reply.Length > 1 Then All(box).Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = reply(1)
                                    All(box).OfType(Of Button).First(Function(b) b.Text = reply(0)).PerformClick()
                                End Sub
         Timers.Add(timer)
@@ -135,4 +133,17 @@ Module Ui
         Dim at = list.Items(index).Bounds.Location + New Drawing.Size(2, 2)
         Raise(list, handler, New MouseEventArgs(button, 2, at.X, at.Y, 0))
     End Sub
+End Module
+Module Dbg
+    Function Describe() As String
+        Dim s = ""
+        For Each f As Form In Application.OpenForms
+            s &= f.GetType().FullName & " '" & f.Text & "' " & f.Modal & ": "
+            For Each c As Control In All(f)
+                s &= c.GetType().Name & "[" & c.Name & "|" & c.Text & "] "
+            Next
+            s &= vbLf
+        Next
+        Return s
+    End Function
 End Module
