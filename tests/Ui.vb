@@ -21,7 +21,6 @@ Public Class Session
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(AddressOf Ui.Fresh)
-        File.Delete(Ui.ParIni)
     End Sub
 End Class
 
@@ -30,7 +29,7 @@ End Class
 Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Timers As New List(Of System.Windows.Forms.Timer)
-    ' The message boxes seen, as "caption|text", and the windows answered.
+    ' The modal windows answered, as "caption|text" (the text of a message box).
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly ParIni As String = Path.Combine(Path.GetDirectoryName(GetType(App).Assembly.Location), "Par.ini")
 
@@ -133,17 +132,4 @@ Module Ui
         Dim at = list.Items(index).Bounds.Location + New Drawing.Size(2, 2)
         Raise(list, handler, New MouseEventArgs(button, 2, at.X, at.Y, 0))
     End Sub
-End Module
-Module Dbg
-    Function Describe() As String
-        Dim s = ""
-        For Each f As Form In Application.OpenForms
-            s &= f.GetType().FullName & " '" & f.Text & "' " & f.Modal & ": "
-            For Each c As Control In All(f)
-                s &= c.GetType().Name & "[" & c.Name & "|" & c.Text & "] "
-            Next
-            s &= vbLf
-        Next
-        Return s
-    End Function
 End Module
