@@ -9,7 +9,7 @@ Public Class Parcel_Hydex
         End Using
     End Function
 
-    Function Cell(Row As String, Name As String) As String
+    Private Function Cell(Row As String, Name As String) As String
         Return Split(Split(Row, "<span class=""" + Name + """>")(1), "</span>")(0)
     End Function
 
