@@ -8,7 +8,7 @@ Public Class Edit_Data
         Company.Items.Add("EMS")
         Company.Items.Add("우체국택배")
         Company.Items.Add("한진택배")
-        Company.Items.Add("롯데택배(현대)")
+        Company.Items.Add("롯데택배")
         Company.Items.Add("DHL")
         Company.Items.Add("KGB택배")
         Company.Items.Add("일양로지스")

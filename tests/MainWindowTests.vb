@@ -83,9 +83,16 @@ Public Class MainWindowTests
                    editor.memo.Text = "고친메모"
                    editor.CheckBox1.Checked = False
                    editor.RadioButton2.Checked = True
+                   editor.Company.SelectedItem = editor.Company.Items.Cast(Of String).Single(Function(c) c.StartsWith("롯데"))
+                   editor.PerNum_Text.Text = "612345678902"
                    editor.Button1.PerformClick()
-                   Assert.StartsWith("고친메모|보낸이2|한진택배|222|배송중|받는택배|", Rows(Forms.Form1.ListView1)(1))
-                   Assert.StartsWith("고친메모ˇ한진택배ˇ222ˇ", File.ReadAllLines(ParIni)(1))
+                   Assert.StartsWith("고친메모|보낸이2|롯데택배|612345678902|배송중|받는택배|", Rows(Forms.Form1.ListView1)(1))
+                   Assert.StartsWith("고친메모ˇ롯데택배ˇ612345678902ˇ", File.ReadAllLines(ParIni)(1))
+
+                   Ui.Answer("OK")
+                   ClickRow(Forms.Form1.ListView1, 1, "OnMouseDoubleClick")
+                   Assert.Empty(Seen)
+                   Assert.Equal("2026-12-12 10:30|인천남동|집하|032-555-1212", Rows(Forms.Parcel_Hydex.ListView1).First())
                End Sub)
     End Sub
 
