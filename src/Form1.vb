@@ -521,7 +521,7 @@ LoadMe:
             ParSave()
 
 
-            If ComData = "CJ대한통운" Or ComData = "로젠택배" Or ComData = "한진택배" Then
+            If ComData = "CJ대한통운" Or ComData = "로젠택배" Or ComData = "한진택배" Or ComData = "롯데택배" Then
             Else
                 Form4.Show()
 
@@ -629,7 +629,9 @@ LoadMe:
         Do While strTemp <> ""
 
             ' Each line must hold seven comma-separated fields in backup order. There is no
-            ' quoting, so a comma inside a memo or sender moves every later field.
+            ' quoting, so a comma inside a memo or sender moves every later field. Six more commas
+            ' give a shorter line empty fields instead of the previous line's values.
+            strTemp = strTemp & ",,,,,,"
             sTemp = Split(strTemp, ",")(0)
             sTemp2 = Split(strTemp, ",")(1)
             sTemp3 = Split(strTemp, ",")(2)
@@ -679,6 +681,8 @@ LoadMe:
         ListT2 = "1"
         index_List = ListView1.FocusedItem.Index
         Call Lo__()
+        ' Lo__ leaves ListT2 as it is when it exits early, as for an unsupported company.
+        ListT2 = "0"
     End Sub
     Private Sub ListView1_MouseClick1(sender As Object, e As MouseEventArgs) Handles ListView1.MouseClick
 
@@ -726,10 +730,8 @@ LoadMe:
     Public Sub ParSave()
 
         On Error Resume Next
-        ' Kill raises an error when Par.ini does not exist yet, and Resume Next lets the first
-        ' save continue. A row with fewer than seven columns also fails its line under Resume Next
-        ' and is left out of the file.
-        Kill(My.Application.Info.DirectoryPath & "\Par.ini")
+        ' A row with fewer than seven columns fails its line under Resume Next and is left out of
+        ' the file.
         Dim sT = ""
         For Each data In ListView1.Items
             ' Fields are written as memo, company, number, time, status, direction, sender, which
@@ -739,11 +741,21 @@ LoadMe:
         Next
 
         ' With no encoding given, StreamWriter writes UTF-8, which matches the UTF-8 reader in
-        ' ParLoad. "ˇ" is not ASCII and needs that match to round-trip.
-        Dim file As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\Par.ini")
+        ' ParLoad. "ˇ" is not ASCII and needs that match to round-trip. The list is written to
+        ' Par.ini.new and replaces Par.ini only once written, so a failed write keeps the saved rows
+        ' and is reported.
+        Err.Clear()
+        Dim file As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\Par.ini.new")
         file.Write(sT)
 
         file.Close()
+        If Err.Number = 0 Then
+            ' Kill raises an error when Par.ini does not exist yet, and the first save goes on.
+            Kill(My.Application.Info.DirectoryPath & "\Par.ini")
+            Err.Clear()
+            Rename(My.Application.Info.DirectoryPath & "\Par.ini.new", My.Application.Info.DirectoryPath & "\Par.ini")
+        End If
+        If Err.Number <> 0 Then MsgBox("목록을 저장하지 못했습니다." & vbCrLf & "저장위치: " & My.Application.Info.DirectoryPath & "\Par.ini", vbCritical, "저장 실패")
     End Sub
     Private Sub SaveButton_Click(sender As Object, e As EventArgs)
         ParSave()
@@ -762,11 +774,16 @@ LoadMe:
                 sT += data.Subitems(0).text & "," & data.Subitems(2).text & "," & data.Subitems(3).text & "," & data.Subitems(6).text & "," & data.Subitems(4).text & "," & data.Subitems(5).text & "," & data.Subitems(1).text & vbCrLf
             Next
             ' Encoding.UTF8 writes a byte-order mark, which lets ParLoad_CVS detect UTF-8 despite
-            ' its ANSI default.
+            ' its ANSI default. A failed write is reported instead of the success message.
+            Err.Clear()
             Dim file As New System.IO.StreamWriter(SaveFile.FileName, False, System.Text.Encoding.UTF8)
             file.Write(sT)
 
             file.Close()
+            If Err.Number <> 0 Then
+                MsgBox("백업에 실패하였습니다." & vbCrLf & "저장위치: " & SaveFile.FileName, vbCritical, "백업 실패")
+                Exit Sub
+            End If
             MsgBox("백업이 완료되었습니다." & vbCrLf & "저장위치: " & SaveFile.FileName, vbInformation, "요청한 작업이 성공적으로 완료됨.")
 
         End If

@@ -27,6 +27,7 @@ Public Class Paecel_ilogen
             getSource = tr.ReadToEnd()
             webRes.Close()
         Else
+            webRes.Close()
             webReq.Abort()
         End If
 
@@ -53,13 +54,13 @@ Public Class Paecel_ilogen
 
         ListView1.Items.Clear()
 
+        ' A failed request, a missing marker or a Nothing source makes the user get the
+        ' manual-lookup prompt.
+        On Error GoTo L1
+
         Dim Source = getSource(ParcelNumber)
 
         Dim Tmp2$
-
-        ' A missing marker or a Nothing source makes an index fail here, and the user gets the
-        ' manual-lookup prompt.
-        On Error GoTo L1
 
         Tmp2 = Split(Split(Source, "<!-- 물품정보 -->")(1), "<td class=""font_9_b"" bgcolor=""DFD6C5"" align=""right"" height=""18"">집하일 |</td>")(0)
         Label2.Text = Label2.Text & Split(Split(Tmp2, "<td class=""font_9"">&nbsp;")(1), "</td>")(0)
@@ -88,6 +89,7 @@ Public Class Paecel_ilogen
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Usplit(Split(Split(Tmp2, "<a href=""javascript:alert('연락처:")(i), "' +')")(0), "'+'('+'", 0))
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Split(Split(Tmp2, vbTab + "<td class=""font_9"">&nbsp;")(i), "</td>")(0))
         Next
+        Exit Sub
 L0:
         ' Error 9 is subscript out of range, raised when a Split has fewer pieces than the row
         ' index. This is how the loop ends after the last delivery row, so it exits quietly. Any

@@ -19,6 +19,7 @@ Public Class Parcel_Hajin
             strContent = tr.ReadToEnd
             webRes.Close()
         Else
+            webRes.Close()
             webReq.Abort()
         End If
         Return strContent
@@ -47,11 +48,12 @@ Public Class Parcel_Hajin
         Label9.Text = ""
         Label10.Text = ""
         Label11.Text = ""
-        Dim Str = getSource(ParcelNumber)
-        ' Any failure while reading the header cells shows the manual lookup hint instead.
+        ' Any failure while fetching the page or reading the header cells shows the manual lookup
+        ' hint instead. The number is shown first, for the manual lookup.
         On Error GoTo L1
 
         Label1.Text = ParcelNumber
+        Dim Str = getSource(ParcelNumber)
         ' Cells are counted after the last result-table image: 2 goods, 3 quantity, 5 sender, 6
         ' recipient. The trailing "님", spaces and line breaks are dropped.
         Label2.Text = Replace(Replace(Split(Split(Usplit(Str, "/img/inquiry/h5_result_th07.gif", 0), "<td class=""bb"">")(5), "님</td>")(0), " ", ""), vbCrLf, "")
@@ -80,6 +82,7 @@ Public Class Parcel_Hajin
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Replace(Replace(Split(Usplit(Split(List, "<tr>")(i), "<div align=""left"">", 0), ".")(0), "<strong>", ""), "</strong>", " "))
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Split(Usplit(Split(List, "<tr>")(i), "<td class=""rw"">", 0), "</td>")(0))
         Next
+        Exit Sub
 L0:
         ' Error 9 means subscript out of range, which is the expected end of rows.
         If Err.Number = 9 Then

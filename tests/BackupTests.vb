@@ -21,8 +21,17 @@ Public Class BackupTests
     End Function
 
     <Fact>
-    Sub BackupWritesTheListInParIniFieldOrderAsUtf8Csv()
+    Sub BackupWritesTheListInParIniFieldOrderAsUtf8CsvAndSaysSoWhenTheFileCannotBeWritten()
         Ui.Run(Sub()
+                   Start()
+                   ' First a file that another program holds open.
+                   Dim held = Path.Combine(Folder, "held.csv")
+                   Using open As New FileStream(held, FileMode.Create, FileAccess.Write, FileShare.None)
+                       Ui.Answer("Save|" & held, "OK", "OK")
+                       Forms.Form1.BackupButton1.PerformClick()
+                   End Using
+                   Assert.Equal("백업 실패|백업에 실패하였습니다." & vbCrLf & "저장위치: " & held, Seen.Last())
+                   ' A new window, whose file dialog has no file name from before to open at.
                    Start()
                    Dim backup = Path.Combine(Folder, "backup.csv")
                    Ui.Answer("Save|" & backup, "OK")

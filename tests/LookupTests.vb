@@ -103,26 +103,40 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Sub LotteLookupListsTheParcelInParcelHydexAndShowsForm4()
+    Sub LotteLookupListsTheParcelInParcelHydexAndFillsForm4WithoutShowingIt()
         Ui.Run(Sub()
                    Ui.Fresh()
                    Lookup("롯데택배", "412345678901")
                    Assert.True(Forms.Parcel_Hydex.Visible)
                    Assert.Equal(First, Rows(Forms.Parcel_Hydex.ListView1))
-                   Assert.True(Forms.Form4.Visible)
+                   Assert.False(Forms.Form4.Visible)
                    Assert.Equal({"롯데택배", "412345678901", "1588-2121", "http://www.hlc.co.kr/"}, Shown())
                End Sub)
     End Sub
 
     <Fact>
-    Sub UnknownNumbersGiveTheAutomaticLookupFailureMessage()
+    Sub UnknownNumbersAndARefusedConnectionGiveTheAutomaticLookupFailureMessage()
+        Dim standIn = WebRequest.DefaultWebProxy
         Ui.Run(Sub()
                    Ui.Fresh()
-                   Ui.Answer("OK", "OK", "OK", "OK")
+                   Ui.Answer("OK", "OK", "OK", "OK", "OK", "OK", "OK", "OK")
                    For Each courier In {"한진택배", "로젠택배", "CJ대한통운", "롯데택배"}
                        Lookup(courier, "999")
                    Next
-                   Assert.Equal(4, Seen.Where(Function(s) s.StartsWith("자동조회 실패|운송장 자동조회에 실패하였습니다.")).Count())
+                   ' Nothing listens on a port just let go, so each request is refused.
+                   Dim closed As New TcpListener(IPAddress.Loopback, 0)
+                   closed.Start()
+                   closed.Stop()
+                   WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(closed.LocalEndpoint, IPEndPoint).Port)
+                   Try
+                       For Each courier In {"한진택배", "로젠택배", "CJ대한통운", "롯데택배"}
+                           Lookup(courier, "412345678901")
+                       Next
+                   Finally
+                       WebRequest.DefaultWebProxy = standIn
+                   End Try
+                   Assert.Equal(8, Seen.Where(Function(s) s.StartsWith("자동조회 실패|운송장 자동조회에 실패하였습니다.")).Count())
+                   Assert.Equal("412345678901", Forms.Parcel_Hajin.Label1.Text)
                    Assert.Empty(Forms.Parcel_Hajin.ListView1.Items)
                    Assert.Empty(Forms.Paecel_ilogen.ListView1.Items)
                    Assert.Empty(Forms.Parcel_CJ.ListView1.Items)

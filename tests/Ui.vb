@@ -80,6 +80,8 @@ Module Ui
     ''' <summary>
     ''' Answers the modal windows that open next, in order, as a user would: each reply is the text
     ''' of the button to press, and for a file dialog the button and the file name ("Open|/tmp/a.csv").
+    ''' A new timer answers the rest, so a window that opens inside a press (a file dialog's question
+    ''' whether to overwrite) is answered too.
     ''' </summary>
     Sub Answer(ParamArray replies As String())
         Dim queue As New Queue(Of String)(replies)
@@ -90,7 +92,8 @@ Module Ui
                                    Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    Seen.Add(box.Text & "|" & If(text Is Nothing, "", text.GetValue(box)))
                                    Dim reply = queue.Dequeue().Split("|"c)
-                                   If queue.Count = 0 Then timer.Stop()
+                                   timer.Stop()
+                                   If queue.Count > 0 Then Answer(queue.ToArray())
                                    If reply.Length > 1 Then All(box).Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = reply(1)
                                    All(box).OfType(Of Button).First(Function(b) b.Text = reply(0)).PerformClick()
                                End Sub
