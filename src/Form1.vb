@@ -744,18 +744,19 @@ LoadMe:
         ' ParLoad. "ˇ" is not ASCII and needs that match to round-trip. The list is written to
         ' Par.ini.new and replaces Par.ini only once written, so a failed write keeps the saved rows
         ' and is reported.
+        Dim ini = My.Application.Info.DirectoryPath & "\Par.ini"
         Err.Clear()
-        Dim file As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\Par.ini.new")
+        Dim file As New System.IO.StreamWriter(ini & ".new")
         file.Write(sT)
 
         file.Close()
         If Err.Number = 0 Then
             ' Kill raises an error when Par.ini does not exist yet, and the first save goes on.
-            Kill(My.Application.Info.DirectoryPath & "\Par.ini")
+            Kill(ini)
             Err.Clear()
-            Rename(My.Application.Info.DirectoryPath & "\Par.ini.new", My.Application.Info.DirectoryPath & "\Par.ini")
+            Rename(ini & ".new", ini)
         End If
-        If Err.Number <> 0 Then MsgBox("목록을 저장하지 못했습니다." & vbCrLf & "저장위치: " & My.Application.Info.DirectoryPath & "\Par.ini", vbCritical, "저장 실패")
+        If Err.Number <> 0 Then MsgBox("목록을 저장하지 못했습니다." & vbCrLf & "저장위치: " & ini, vbCritical, "저장 실패")
     End Sub
     Private Sub SaveButton_Click(sender As Object, e As EventArgs)
         ParSave()

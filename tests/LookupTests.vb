@@ -120,7 +120,8 @@ Public Class LookupTests
         Ui.Run(Sub()
                    Ui.Fresh()
                    Ui.Answer("OK", "OK", "OK", "OK", "OK", "OK", "OK", "OK")
-                   For Each courier In {"한진택배", "로젠택배", "CJ대한통운", "롯데택배"}
+                   Dim couriers = {"한진택배", "로젠택배", "CJ대한통운", "롯데택배"}
+                   For Each courier In couriers
                        Lookup(courier, "999")
                    Next
                    ' Nothing listens on a port just let go, so each request is refused.
@@ -129,7 +130,7 @@ Public Class LookupTests
                    closed.Stop()
                    WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(closed.LocalEndpoint, IPEndPoint).Port)
                    Try
-                       For Each courier In {"한진택배", "로젠택배", "CJ대한통운", "롯데택배"}
+                       For Each courier In couriers
                            Lookup(courier, "412345678901")
                        Next
                    Finally
