@@ -606,9 +606,9 @@ LoadMe:
         file.Close()
 
     End Sub
-    Sub ParLoad_CVS(ByVal cvs_url As String)
+    Sub ParLoad_CSV(ByVal csv_url As String)
         On Error Resume Next
-        If FileIO.FileSystem.FileExists(cvs_url) = False Then
+        If FileIO.FileSystem.FileExists(csv_url) = False Then
             MsgBox("파일이 존재하지않습니다.")
         Else
 
@@ -624,7 +624,7 @@ LoadMe:
         ' Encoding.Default is the system ANSI code page. This StreamReader constructor still
         ' honours a byte-order mark, so UTF-8 backups with a BOM are read as UTF-8, and files
         ' without one are read in the ANSI page.
-        Dim file As New System.IO.StreamReader(cvs_url, System.Text.Encoding.Default)
+        Dim file As New System.IO.StreamReader(csv_url, System.Text.Encoding.Default)
         strTemp = file.ReadLine
         Do While strTemp <> ""
 
@@ -735,7 +735,7 @@ LoadMe:
         Dim sT = ""
         For Each data In ListView1.Items
             ' Fields are written as memo, company, number, time, status, direction, sender, which
-            ' is not the column order. ParLoad and ParLoad_CVS read this order back, so all three
+            ' is not the column order. ParLoad and ParLoad_CSV read this order back, so all three
             ' must change together. No field may contain "ˇ".
             sT += data.Subitems(0).text & "ˇ" & data.Subitems(2).text & "ˇ" & data.Subitems(3).text & "ˇ" & data.Subitems(6).text & "ˇ" & data.Subitems(4).text & "ˇ" & data.Subitems(5).text & "ˇ" & data.Subitems(1).text & vbCrLf
         Next
@@ -771,10 +771,10 @@ LoadMe:
             Dim sT = ""
 
             For Each data In ListView1.Items
-                ' Same field order as Par.ini, so ParLoad_CVS can restore this file.
+                ' Same field order as Par.ini, so ParLoad_CSV can restore this file.
                 sT += data.Subitems(0).text & "," & data.Subitems(2).text & "," & data.Subitems(3).text & "," & data.Subitems(6).text & "," & data.Subitems(4).text & "," & data.Subitems(5).text & "," & data.Subitems(1).text & vbCrLf
             Next
-            ' Encoding.UTF8 writes a byte-order mark, which lets ParLoad_CVS detect UTF-8 despite
+            ' Encoding.UTF8 writes a byte-order mark, which lets ParLoad_CSV detect UTF-8 despite
             ' its ANSI default. A failed write is reported instead of the success message.
             Err.Clear()
             Dim file As New System.IO.StreamWriter(SaveFile.FileName, False, System.Text.Encoding.UTF8)
@@ -822,7 +822,7 @@ LoadMe:
             ' Yes replaces the whole list with the file's rows and rewrites Par.ini.
             If 확인 = vbYes Then
                 ListView1.Items.Clear()
-                ParLoad_CVS(OpenFileDialog1.FileName)
+                ParLoad_CSV(OpenFileDialog1.FileName)
                 ParSave()
                 MsgBox("성공적으로 불러왔습니다.", vbInformation, "요청한 작업이 성공적으로 완료됨.")
 
