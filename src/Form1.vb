@@ -267,7 +267,7 @@ LoadMe:
 
 
             Parcel_CJ.TextBox1.Text = ParNum
-            Parcel_CJ.Get_CJ(ParNum)
+            Parcel_CJ.Get_Parcel(ParNum)
 
             Parcel_CJ.Show()
 
@@ -301,7 +301,7 @@ LoadMe:
             Form4.web.Navigate("http://www.hydex.net/ehydex/jsp/home/distribution/tracking/tracingView.jsp?InvNo=" & ParNum)
 
             Parcel_Hydex.TextBox1.Text = ParNum
-            Parcel_Hydex.Get_CJ(ParNum)
+            Parcel_Hydex.Get_Parcel(ParNum)
 
             Parcel_Hydex.Show()
 
@@ -314,7 +314,7 @@ LoadMe:
 
 
             Parcel_Hajin.TextBox1.Text = ParNum
-            Parcel_Hajin.Get_CJ(ParNum)
+            Parcel_Hajin.Get_Parcel(ParNum)
 
             Parcel_Hajin.Show()
         ElseIf ComData = "EMS" Then
@@ -359,7 +359,7 @@ LoadMe:
             Form4.web.Navigate("http://www.ilogen.com/mobile/trace_r.asp?gubun=slipno&value1=" & ParNum)
 
             Paecel_ilogen.TextBox1.Text = ParNum
-            Paecel_ilogen.Get_CJ(ParNum)
+            Paecel_ilogen.Get_Parcel(ParNum)
 
             Paecel_ilogen.Show()
         ElseIf ComData = "KG로지스" Then

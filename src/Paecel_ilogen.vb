@@ -22,7 +22,7 @@ Public Class Paecel_ilogen
 
         If webRes.StatusCode = HttpStatusCode.OK Then
             ' The page is decoded as EUC-KR. With another encoding the Korean markers used by
-            ' Get_CJ would not match.
+            ' Get_Parcel would not match.
             tr = New StreamReader(webRes.GetResponseStream(), Encoding.GetEncoding("euc-kr"))
             getSource = tr.ReadToEnd()
             webRes.Close()
@@ -40,7 +40,7 @@ Public Class Paecel_ilogen
         Usplit = tmp(UBound(tmp) - Index)
     End Function
 
-    Public Sub Get_CJ(ByVal ParcelNumber As String)
+    Public Sub Get_Parcel(ByVal ParcelNumber As String)
 
         ListView1.Items.Clear()
         Label1.Text = ""
@@ -102,7 +102,7 @@ L1:
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Get_CJ(TextBox1.Text)
+        Get_Parcel(TextBox1.Text)
     End Sub
 
     Private Sub Form8_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -8,7 +8,7 @@ Public Class Parcel_CJ
         End Using
     End Function
 
-    Sub Get_CJ(ParcelNumber As String)
+    Sub Get_Parcel(ParcelNumber As String)
         ListView1.Items.Clear()
         ' A failed request or a page without the status table shows the manual lookup hint.
         On Error GoTo L1

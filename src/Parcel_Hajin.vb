@@ -35,7 +35,7 @@ Public Class Parcel_Hajin
         Return Result
     End Function
 
-    Sub Get_CJ(ParcelNumber As String)
+    Sub Get_Parcel(ParcelNumber As String)
         ListView1.Items.Clear()
         Label1.Text = ""
         Label2.Text = ""
@@ -95,7 +95,7 @@ L1:
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Get_CJ(TextBox1.Text)
+        Get_Parcel(TextBox1.Text)
     End Sub
 
     Private Sub ListView1_MouseDoubleClick1(sender As Object, e As MouseEventArgs) Handles ListView1.MouseDoubleClick

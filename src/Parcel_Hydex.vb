@@ -13,7 +13,7 @@ Public Class Parcel_Hydex
         Return Split(Split(Row, "<span class=""" + Name + """>")(1), "</span>")(0)
     End Function
 
-    Sub Get_CJ(ParcelNumber As String)
+    Sub Get_Parcel(ParcelNumber As String)
         ListView1.Items.Clear()
         ' A failed request or a page without the trace list shows the manual lookup hint.
         On Error GoTo L1
