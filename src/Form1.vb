@@ -18,7 +18,7 @@ Public Class Form1
     Public ParNum As String
     Public ComData As String
     Public Info1 As String
-    Dim ListT2 As String
+    Dim FromList As String
     Dim ListT3 As String
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -27,7 +27,7 @@ Public Class Form1
         ' Par.ini sits in the executable's folder.
         Call ParLoad(My.Application.Info.DirectoryPath & "\Par.ini")
 
-        ' Lo__ and Company_SelectedIndexChanged compare the combo text against these exact
+        ' Lookup and Company_SelectedIndexChanged compare the combo text against these exact
         ' strings. Renaming an item here means renaming its branch there.
         Company.Items.Add("CJ대한통운")
         Company.Items.Add("CVSnet 편의점택배")
@@ -233,7 +233,7 @@ Public Class Form1
     End Sub
 
 
-    Sub Lo__()
+    Sub Lookup()
 
         ParNum = Me.PerNum_Text.Text
         ComData = Company.Text
@@ -430,7 +430,7 @@ LoadMe:
             Form4.고객센터.Text = "043-222-4582"
             Form4.홈페이지.Text = "http://www.ds3211.co.kr"
             Info1 = "고객지원 센터 업무시간 (전화)" & vbCrLf & "대신택배 본사(043-222-4582)" & vbCrLf & "* 고객지원 센터 업무시간은 다를 수 있음"
-            ' Once this branch runs, errors are skipped for the rest of Lo__, including the
+            ' Once this branch runs, errors are skipped for the rest of Lookup, including the
             ' row-adding and ParSave code below.
             On Error Resume Next
             Dim bill_no1 As String
@@ -479,9 +479,9 @@ LoadMe:
             Exit Sub
         End If
 
-        ' ListT2 = "1" means the lookup came from a double-click on an existing row, so no new row
+        ' FromList = "1" means the lookup came from a double-click on an existing row, so no new row
         ' is added.
-        If ListT2 = "1" Then
+        If FromList = "1" Then
             ' These companies are shown in their own forms, opened in the branches above, so Form4
             ' is not shown for them.
             If ComData = "CJ대한통운" Or ComData = "로젠택배" Or ComData = "한진택배" Or ComData = "롯데택배" Then
@@ -530,13 +530,13 @@ LoadMe:
 
         End If
 읽기:
-        ' Both paths end here. The inputs return to their empty state and ListT2 returns to "0",
-        ' so the next Lo__ call adds a row unless a double-click sets it again.
+        ' Both paths end here. The inputs return to their empty state and FromList returns to "0",
+        ' so the next Lookup call adds a row unless a double-click sets it again.
         PerNum_Text.Text = ""
         Company.Text = "회사를 선택해주세요."
         memo.Text = ""
         sender_.Text = ""
-        ListT2 = "0"
+        FromList = "0"
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         End
@@ -585,7 +585,7 @@ LoadMe:
             ListView1.Items.Add(sTemp)
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(sTemp7)
 
-            ' Rows stored as "현대택배" are listed as "롯데택배", the name Lo__ branches on. The next
+            ' Rows stored as "현대택배" are listed as "롯데택배", the name Lookup branches on. The next
             ' ParSave writes the new name to the file.
             If sTemp2 = "현대택배" Then
                 ListView1.Items(ListView1.Items.Count - 1).SubItems.Add("롯데택배")
@@ -677,12 +677,12 @@ LoadMe:
         ListView1.SelectedItems(0).Checked = False
         PerNum_Text.Text = ListView1.SelectedItems(0).SubItems(3).Text
         Company.Text = ListView1.SelectedItems(0).SubItems(2).Text
-        ' Tells Lo__ to look up this row without appending a duplicate.
-        ListT2 = "1"
+        ' Tells Lookup to look up this row without appending a duplicate.
+        FromList = "1"
         index_List = ListView1.FocusedItem.Index
-        Call Lo__()
-        ' Lo__ leaves ListT2 as it is when it exits early, as for an unsupported company.
-        ListT2 = "0"
+        Call Lookup()
+        ' Lookup leaves FromList as it is when it exits early, as for an unsupported company.
+        FromList = "0"
     End Sub
     Private Sub ListView1_MouseClick1(sender As Object, e As MouseEventArgs) Handles ListView1.MouseClick
 
@@ -914,7 +914,7 @@ LoadMe:
     End Function
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
-        Call Lo__()
+        Call Lookup()
 
     End Sub
 
@@ -931,7 +931,7 @@ LoadMe:
         ListView1.Items(index_).SubItems(3).Text = ParNum
         ListView1.Items(index_).SubItems(4).Text = Status
         ListView1.Items(index_).SubItems(5).Text = Who
-        ' Column 6 always gets the current time, in the same format Lo__ uses for new rows.
+        ' Column 6 always gets the current time, in the same format Lookup uses for new rows.
         ListView1.Items(index_).SubItems(6).Text = Now.ToString("yy-MM-dd HH:mm")
         ParSave()
     End Sub
