@@ -14,11 +14,11 @@ Public Class Paecel_ilogen
     ''' Returns Nothing when the status is not OK.
     ''' </summary>
     Private Function getSource(ParcelNumber_ As String)
-        webReq = DirectCast(WebRequest.Create("http://m.ilogen.com/mobile/trace_r.asp?gubun=slipno&value1=" + ParcelNumber_ + "&page=fixcust"), HttpWebRequest)
+        webReq = HttpWebRequest.Create("http://m.ilogen.com/mobile/trace_r.asp?gubun=slipno&value1=" + ParcelNumber_ + "&page=fixcust")
         webReq.Method = "GET"
         webReq.UserAgent = "Mozilla/5.0 (Windows NT 6.3; WOW64; rv:36.0) Gecko/20100101 Firefox/36.0"
         webReq.Accept = "text/html,application/xhtml+xml,application/xml;q=0.9,*/*;q=0.8"
-        webRes = DirectCast(webReq.GetResponse(), HttpWebResponse)
+        webRes = webReq.GetResponse()
 
         If webRes.StatusCode = HttpStatusCode.OK Then
             ' The page is decoded as EUC-KR. With another encoding the Korean markers used by
@@ -105,7 +105,7 @@ L1:
         Get_Parcel(TextBox1.Text)
     End Sub
 
-    Private Sub Form8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Paecel_ilogen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
