@@ -62,16 +62,14 @@ Public Class Form1
     Public Function base64En(ByVal Content As String)
 
         Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Content)
-        Dim converted As String = Convert.ToBase64String(bytes)
 
-        Return converted
+        Return Convert.ToBase64String(bytes)
 
     End Function
     Public Function Base64De(ByVal Content As String)
         Dim b As Byte() = Convert.FromBase64String(Content)
-        Dim Result As String = System.Text.Encoding.UTF8.GetString(b)
 
-        Return Result
+        Return System.Text.Encoding.UTF8.GetString(b)
     End Function
 
     ''' <summary>
@@ -81,7 +79,7 @@ Public Class Form1
     ''' </summary>
     Sub AES_Encrypt(PlainText As String, Password As String, salt As String)
         Dim HashName As String = "SHA1"
-        Dim PasswordIterations As String = 2
+        Dim PasswordIterations As Integer = 2
         ' Used as the CBC IV. Its 16 ASCII characters give the 16 bytes that Rijndael's default
         ' 128-bit block needs. AES_Decrypt holds the same string.
         Dim saltValue As String = "ParcelScrtpyrt12"
@@ -157,7 +155,7 @@ Public Class Form1
     ''' </summary>
     Sub AES_Decrypt(CipherText As String, password As String, salt As String)
         Dim HashName As String = "SHA1"
-        Dim PasswordIterations As String = 2
+        Dim PasswordIterations As Integer = 2
         Dim saltValue As String = "ParcelScrtpyrt12"
         Dim KeySize As Integer = 256
         If String.IsNullOrEmpty(CipherText) Then
@@ -719,7 +717,7 @@ LoadMe:
 
         ' Normal completion also falls through to this label with Err.Number 0, so only error
         ' numbers other than 0 and 5 are shown.
-        If Err.Number = "5" Or Err.Number = "0" Then
+        If Err.Number = 5 Or Err.Number = 0 Then
 
         Else
             MsgBox("Err:" & Err.Number)
@@ -818,7 +816,7 @@ LoadMe:
                 Exit Sub
             End If
 
-            Dim 확인 As String = MsgBox("백업파일을 덮어씌우시겠습니까?" & vbCrLf & "덮어씌우실경우 기존의 정보는 삭제됩니다.", MsgBoxStyle.YesNoCancel + vbQuestion, "처리방식 결정")
+            Dim 확인 As MsgBoxResult = MsgBox("백업파일을 덮어씌우시겠습니까?" & vbCrLf & "덮어씌우실경우 기존의 정보는 삭제됩니다.", MsgBoxStyle.YesNoCancel + vbQuestion, "처리방식 결정")
             ' Yes replaces the whole list with the file's rows and rewrites Par.ini.
             If 확인 = vbYes Then
                 ListView1.Items.Clear()
