@@ -27,12 +27,10 @@ Public Class Parcel_Hajin
 
     Function Usplit(ByVal Str As String, Detr As String, Index As Integer) As String
         Dim Temp As String()
-        Dim Result As String
         Temp = Split(Str, Detr)
         ' Index counts back from the end: 0 returns the text after the last delimiter, or the
         ' whole string if the delimiter is absent. An Index past the start raises error 9.
-        Result = Temp(UBound(Temp) - Index)
-        Return Result
+        Return Temp(UBound(Temp) - Index)
     End Function
 
     Sub Get_Parcel(ParcelNumber As String)
@@ -102,7 +100,7 @@ L1:
         ' With no selection or fewer sub-items, the failing assignments are skipped and the form
         ' still opens.
         On Error Resume Next
-        Parcel_Info_Hajin.TextBox0.Text = (ListView1.SelectedItems(0).SubItems(0).Text)
+        Parcel_Info_Hajin.TextBox0.Text = ListView1.SelectedItems(0).SubItems(0).Text
 
         Parcel_Info_Hajin.TextBox1.Text = ListView1.SelectedItems(0).SubItems(1).Text
 
