@@ -27,22 +27,22 @@ Public Class Edit_Data
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim A As String, B As String
+        Dim Status As String, Who As String
         If CheckBox1.Checked = True Then
-            A = "배송완료"
+            Status = "배송완료"
         Else
-            A = "배송중"
+            Status = "배송중"
         End If
         If RadioButton1.Checked = True Then
-            B = "보내는택배"
+            Who = "보내는택배"
         Else
-            B = "받는택배"
+            Who = "받는택배"
         End If
 
         ' Label1 holds the list row index as text; Val turns any text without a leading number,
         ' such as the designer default, into row 0. The timestamp uses a two-digit year and
         ' 24-hour time.
-        Form1.CS_Edit(memo.Text, sender_.Text, Company.Text, PerNum_Text.Text, A, B, Now.ToString("yy-MM-dd HH:mm"), CInt(Val(Label1.Text)))
+        Form1.CS_Edit(memo.Text, sender_.Text, Company.Text, PerNum_Text.Text, Status, Who, Now.ToString("yy-MM-dd HH:mm"), CInt(Val(Label1.Text)))
         Close()
     End Sub
 
