@@ -1,4 +1,4 @@
-' The CSV jobs: 백업, 불러오기 and .CSV 대량등록 (Form5), each through its file dialog.
+' The CSV features: 백업, 불러오기 and .CSV 대량등록 (Form5), each through its file dialog.
 <Collection("UI")>
 Public Class BackupTests
     Implements IDisposable

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports System.Text
 
-' The main window's own jobs: start, input checks, the saved list and its editing, hints, helpers.
+' The main window's own features: start, input checks, the saved list and its editing, hints, helpers.
 <Collection("UI")>
 Public Class MainWindowTests
     Private Const Saved = "메모ˇ현대택배ˇ111ˇ26-12-01 10:00ˇ배송중ˇ받는택배ˇ보낸이" & vbCrLf & "메모2ˇ한진택배ˇ222ˇ26-12-02 11:00ˇ배송완료ˇ보내는택배ˇ보낸이2" & vbCrLf
